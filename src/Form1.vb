@@ -34,6 +34,11 @@ Public Class Form1
         TextBox6.Text = My.Settings.searchk3
         TextBox8.Text = My.Settings.searchk4
         TextBox10.Text = My.Settings.searchk5
+        TextBox3.Text = My.Settings.search1
+        TextBox5.Text = My.Settings.search2
+        TextBox7.Text = My.Settings.search3
+        TextBox9.Text = My.Settings.search4
+        TextBox11.Text = My.Settings.search5
 
         ' My.Settings.pass1 is the saved link, not a password; the login password is
         ' My.Settings.pass. Filling TextBox1 also fills TextBox12 and TextBox13 through
@@ -67,22 +72,21 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Try
-        Catch
-            MsgBox("Could not connect to site. Ett problem kan vara att du inte har lag till en hemsida, gå till verktyg / byt hemsida skriv adressen tryck sen OK. Klicka sen på hemsida.")
-        End Try
         ' Plain string comparison with the stored setting. An empty saved password matches an
         ' empty entry.
         If pass1.Text = My.Settings.pass Then
-            ' If home is empty or cannot be started, Process.Start throws here, before the toolbar
-            ' and tabs are shown, and the form stays locked.
-            Process.Start(My.Settings.home)
+            ' If home is empty or cannot be started, the message says how to change it, and the
+            ' login goes on to show the toolbar and tabs.
+            Try
+                Process.Start(My.Settings.home)
+            Catch
+                MsgBox("Could not connect to site. Ett problem kan vara att du inte har lag till en hemsida, gå till verktyg / byt hemsida skriv adressen tryck sen OK. Klicka sen på hemsida.")
+            End Try
             ToolStrip1.Visible = True
             TabControl1.Visible = True
             GroupBox1.Visible = False
-            ' Saves the command boxes into searchk1..5 and the URL boxes into search1..5 on every
-            ' login. TextBox3..11 are not read from settings in Form1_Load, so after login
-            ' search1..5 hold whatever text those boxes contain.
+            ' Button7 saves the command and URL boxes, but its tab is not shown at login, so
+            ' PerformClick saves nothing here.
             Button7.PerformClick()
         Else
             MsgBox("Invalid password. Please try again")
@@ -264,8 +268,8 @@ Public Class Form1
             ' any input, which is why the help text asks that no field be left empty. With the
             ' default "1 ", typing "1 katt" becomes search1 followed by "katt".
             If TextBox1.Text.StartsWith(TextBox2.Text) Then
-                ' The URL comes from My.Settings.search1, not TextBox3. The two match after login
-                ' because Button7 saves the boxes then; edits to TextBox3 only reach this line
+                ' The URL comes from My.Settings.search1, not TextBox3. The two match from the start,
+                ' since Form1_Load fills TextBox3 from search1; edits to TextBox3 only reach this line
                 ' after Spara.
                 TextBox1.Text = TextBox1.Text.Replace(TextBox2.Text, My.Settings.search1)
                 Process.Start(TextBox1.Text)
@@ -636,8 +640,8 @@ Public Class Form1
         If TextBox1.Text.StartsWith("a ") Then
             TextBox12.Text = TextBox1.Text.Replace("a ", "")
         End If
-        If TextBox1.Text.StartsWith("an ") Then
-            TextBox12.Text = TextBox1.Text.Replace("an ", "")
+        If TextBox1.Text.StartsWith("ab ") Then
+            TextBox12.Text = TextBox1.Text.Replace("ab ", "")
         End If
     End Sub
 
