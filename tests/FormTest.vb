@@ -31,6 +31,11 @@ Public MustInherit Class FormTest
         If Form IsNot Nothing Then Form.Dispose()
     End Sub
 
+    ' Locked, only the password box shows; unlocked, only the toolbar and the tabs.
+    Protected Shared Sub AssertLocked(f As Form1, locked As Boolean)
+        Assert.Equal({locked, Not locked, Not locked}, {f.GroupBox1.Visible, f.ToolStrip1.Visible, f.TabControl1.Visible})
+    End Sub
+
     ' Raises a control's own event, as a click or a key on it does.
     Protected Shared Sub Raise(target As Object, name As String, e As EventArgs)
         Try
