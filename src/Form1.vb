@@ -151,81 +151,81 @@ Public Class Form1
             End If
 
             If TextBox1.Text.StartsWith("118 ") Then
-                TextBox1.Text = TextBox1.Text.Replace("118 ", "www.118100.se/sok/")
+                TextBox1.Text = Replace(TextBox1.Text, "118 ", "www.118100.se/sok/", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
 
             If TextBox1.Text.StartsWith("w ") Then
-                TextBox1.Text = TextBox1.Text.Replace("w ", "http://sv.wikipedia.org/wiki/")
+                TextBox1.Text = Replace(TextBox1.Text, "w ", "http://sv.wikipedia.org/wiki/", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
 
             If TextBox1.Text.StartsWith("g ") Then
-                TextBox1.Text = TextBox1.Text.Replace("g ", "www.google.se/#hl=sv&source=hp&q=")
+                TextBox1.Text = Replace(TextBox1.Text, "g ", "www.google.se/#hl=sv&source=hp&q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("gb ") Then
-                TextBox1.Text = TextBox1.Text.Replace("gb ", "www.google.se/images?hl=sv&um=1&ie=UTF-8&source=og&sa=N&tab=wi&q=")
+                TextBox1.Text = Replace(TextBox1.Text, "gb ", "www.google.se/images?hl=sv&um=1&ie=UTF-8&source=og&sa=N&tab=wi&q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("gk ") Then
-                TextBox1.Text = TextBox1.Text.Replace("gk ", "http://maps.google.se/maps?hl=sv&q=")
+                TextBox1.Text = Replace(TextBox1.Text, "gk ", "http://maps.google.se/maps?hl=sv&q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("gn ") Then
-                TextBox1.Text = TextBox1.Text.Replace("gn ", "http://news.google.se/news/search?pz=1&cf=all&ned=sv_se&hl=sv&q=")
+                TextBox1.Text = Replace(TextBox1.Text, "gn ", "http://news.google.se/news/search?pz=1&cf=all&ned=sv_se&hl=sv&q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("a ") Then
-                TextBox1.Text = TextBox1.Text.Replace("a ", "http://se.altavista.com/web/results?fr=altavista&itag=ody&q=")
+                TextBox1.Text = Replace(TextBox1.Text, "a ", "http://se.altavista.com/web/results?fr=altavista&itag=ody&q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("ab ") Then
-                TextBox1.Text = TextBox1.Text.Replace("ab ", "http://se.altavista.com/image/results?itag=ody&q=")
+                TextBox1.Text = Replace(TextBox1.Text, "ab ", "http://se.altavista.com/image/results?itag=ody&q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("b ") Then
-                TextBox1.Text = TextBox1.Text.Replace("b ", "www.bing.com/search?q=")
+                TextBox1.Text = Replace(TextBox1.Text, "b ", "www.bing.com/search?q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("bb ") Then
-                TextBox1.Text = TextBox1.Text.Replace("bb ", "www.bing.com/images/search?q=")
+                TextBox1.Text = Replace(TextBox1.Text, "bb ", "www.bing.com/images/search?q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("bn ") Then
-                TextBox1.Text = TextBox1.Text.Replace("bn ", "www.bing.com/news/search?q=")
+                TextBox1.Text = Replace(TextBox1.Text, "bn ", "www.bing.com/news/search?q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("y ") Then
-                TextBox1.Text = TextBox1.Text.Replace("y ", "http://se.search.yahoo.com/search;_ylt=A03uvyi4bMpMOyQBQIJgorl_?vc=&p=")
+                TextBox1.Text = Replace(TextBox1.Text, "y ", "http://se.search.yahoo.com/search;_ylt=A03uvyi4bMpMOyQBQIJgorl_?vc=&p=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("yb ") Then
-                TextBox1.Text = TextBox1.Text.Replace("yb ", "http://se.images.search.yahoo.com/search/images;_ylt=A0WTf2sj1MtM7WYACgIUOAx?p=")
+                TextBox1.Text = Replace(TextBox1.Text, "yb ", "http://se.images.search.yahoo.com/search/images;_ylt=A0WTf2sj1MtM7WYACgIUOAx?p=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("yn ") Then
-                TextBox1.Text = TextBox1.Text.Replace("yn ", "http://se.news.search.yahoo.com/search/news?ei=UTF-8&p=")
+                TextBox1.Text = Replace(TextBox1.Text, "yn ", "http://se.news.search.yahoo.com/search/news?ei=UTF-8&p=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("f ") Then
-                TextBox1.Text = TextBox1.Text.Replace("f ", "http://sv-se.facebook.com/")
+                TextBox1.Text = Replace(TextBox1.Text, "f ", "http://sv-se.facebook.com/", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("t ") Then
-                TextBox1.Text = TextBox1.Text.Replace("t ", "http://twitter.com/#search?q=")
+                TextBox1.Text = Replace(TextBox1.Text, "t ", "http://twitter.com/#search?q=", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("m ") Then
-                TextBox1.Text = TextBox1.Text.Replace("m ", "www.microsoft.se")
+                TextBox1.Text = Replace(TextBox1.Text, "m ", "www.microsoft.se", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("ex ") Then
-                TextBox1.Text = TextBox1.Text.Replace("ex ", "www.expressen.se")
+                TextBox1.Text = Replace(TextBox1.Text, "ex ", "www.expressen.se", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith("af ") Then
-                TextBox1.Text = TextBox1.Text.Replace("af ", "www.aftonbladet.se")
+                TextBox1.Text = Replace(TextBox1.Text, "af ", "www.aftonbladet.se", 1, 1)
                 Process.Start(TextBox1.Text)
             End If
            
@@ -271,23 +271,23 @@ Public Class Form1
                 ' The URL comes from My.Settings.search1, not TextBox3. The two match from the start,
                 ' since Form1_Load fills TextBox3 from search1; edits to TextBox3 only reach this line
                 ' after Spara.
-                TextBox1.Text = TextBox1.Text.Replace(TextBox2.Text, My.Settings.search1)
+                TextBox1.Text = Replace(TextBox1.Text, TextBox2.Text, My.Settings.search1, 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith(TextBox4.Text) Then
-                TextBox1.Text = TextBox1.Text.Replace(TextBox4.Text, My.Settings.search2)
+                TextBox1.Text = Replace(TextBox1.Text, TextBox4.Text, My.Settings.search2, 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith(TextBox6.Text) Then
-                TextBox1.Text = TextBox1.Text.Replace(TextBox6.Text, My.Settings.search3)
+                TextBox1.Text = Replace(TextBox1.Text, TextBox6.Text, My.Settings.search3, 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith(TextBox8.Text) Then
-                TextBox1.Text = TextBox1.Text.Replace(TextBox8.Text, My.Settings.search4)
+                TextBox1.Text = Replace(TextBox1.Text, TextBox8.Text, My.Settings.search4, 1, 1)
                 Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.StartsWith(TextBox10.Text) Then
-                TextBox1.Text = TextBox1.Text.Replace(TextBox10.Text, My.Settings.search5)
+                TextBox1.Text = Replace(TextBox1.Text, TextBox10.Text, My.Settings.search5, 1, 1)
                 Process.Start(TextBox1.Text)
             End If
         End If
@@ -605,43 +605,43 @@ Public Class Form1
     ''' </summary>
     Private Sub TextBox12_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox12.TextChanged
         If TextBox1.Text.StartsWith("g ") Then
-            TextBox12.Text = TextBox1.Text.Replace("g ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "g ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("gb ") Then
-            TextBox12.Text = TextBox1.Text.Replace("gb ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "gb ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("gn ") Then
-            TextBox12.Text = TextBox1.Text.Replace("gn ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "gn ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("gk ") Then
-            TextBox12.Text = TextBox1.Text.Replace("gk ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "gk ", "", 1, 1)
         End If
 
         If TextBox1.Text.StartsWith("b ") Then
-            TextBox12.Text = TextBox1.Text.Replace("b ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "b ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("bb ") Then
-            TextBox12.Text = TextBox1.Text.Replace("bb ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "bb ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("bn ") Then
-            TextBox12.Text = TextBox1.Text.Replace("bn ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "bn ", "", 1, 1)
         End If
 
         If TextBox1.Text.StartsWith("y ") Then
-            TextBox12.Text = TextBox1.Text.Replace("y ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "y ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("yb ") Then
-            TextBox12.Text = TextBox1.Text.Replace("yb ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "yb ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("yn ") Then
-            TextBox12.Text = TextBox1.Text.Replace("yn ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "yn ", "", 1, 1)
         End If
 
         If TextBox1.Text.StartsWith("a ") Then
-            TextBox12.Text = TextBox1.Text.Replace("a ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "a ", "", 1, 1)
         End If
         If TextBox1.Text.StartsWith("ab ") Then
-            TextBox12.Text = TextBox1.Text.Replace("ab ", "")
+            TextBox12.Text = Replace(TextBox1.Text, "ab ", "", 1, 1)
         End If
     End Sub
 

@@ -22,8 +22,10 @@ Public Class AddressBarTests
                     ({"gb katt", "www.google.se/images?hl=sv&um=1&ie=UTF-8&source=og&sa=N&tab=wi&q=katt"}),
                     ({"katt c", "http://www.katt.com"}),
                     ({"g katt s", "www.google.se/#hl=sv&source=hp&q=katt s"}),
+                    ({"g dog food", "www.google.se/#hl=sv&source=hp&q=dog food"}),
                     ({"1 katt s", "http://www.1 katt.se"}),
-                    ({"2 katt", "http://sv.wikipedia.org/wiki/katt"})},
+                    ({"2 katt", "http://sv.wikipedia.org/wiki/katt"}),
+                    ({"2 katt 2 hund", "http://sv.wikipedia.org/wiki/katt 2 hund"})},
                    Sub(typedAndOpened)
                        f.TextBox1.Text = typedAndOpened(0)
                        HandOff(Sub() Enter(f.TextBox1))

@@ -18,6 +18,8 @@ Public Class SearchPanelTests
                        f.TextBox1.Text = prefix & "katt"
                        Assert.Equal({"katt", "katt"}, {f.TextBox12.Text, f.TextBox13.Text})
                    End Sub)
+        f.TextBox1.Text = "g dog food"
+        Assert.Equal({"dog food", "dog food"}, {f.TextBox12.Text, f.TextBox13.Text})
         f.TextBox1.Text = "x katt"
         Assert.Equal({"x katt", "x katt"}, {f.TextBox12.Text, f.TextBox13.Text})
     End Sub
