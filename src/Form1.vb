@@ -47,7 +47,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Form1_clcik(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
+    Private Sub Form1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         'Set panel1 invisible on form1 click.
         Panel1.Visible = False
         Panel2.Visible = False
@@ -240,27 +240,27 @@ Public Class Form1
             If TextBox1.Text.EndsWith(" c") Then
                 TextBox1.Text = TextBox1.Text.Replace(" c", ".com")
                 TextBox1.Text = "http://www." + TextBox1.Text
-                Process.Start("" + (TextBox1.Text))
+                Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.EndsWith(" e") Then
                 TextBox1.Text = TextBox1.Text.Replace(" e", ".eu")
                 TextBox1.Text = "http://www." + TextBox1.Text
-                Process.Start("" + (TextBox1.Text))
+                Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.EndsWith(" n") Then
                 TextBox1.Text = TextBox1.Text.Replace(" n", ".net")
                 TextBox1.Text = "http://www." + TextBox1.Text
-                Process.Start("" + (TextBox1.Text))
+                Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.EndsWith(" o") Then
                 TextBox1.Text = TextBox1.Text.Replace(" o", ".org")
                 TextBox1.Text = "http://www." + TextBox1.Text
-                Process.Start("" + (TextBox1.Text))
+                Process.Start(TextBox1.Text)
             End If
             If TextBox1.Text.EndsWith(" u") Then
                 TextBox1.Text = TextBox1.Text.Replace(" u", ".nu")
                 TextBox1.Text = "http://www." + TextBox1.Text
-                Process.Start("" + (TextBox1.Text))
+                Process.Start(TextBox1.Text)
             End If
            
             ' The five user commands are tested after every built-in rule, against text those
